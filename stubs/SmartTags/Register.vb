@@ -1,6 +1,6 @@
 ' Stand-in for registering the smart tag DLLs, as regsvr32 does on Windows: writes each
 ' stand-in's ProgID under the keys that Smart Tag Explorer lists. Run it once before starting.
-Module Register
+Public Module Register
 
     Public Const SMARTTAGKEY As String = "Software\Microsoft\Office\Common\Smart Tag\"
 
