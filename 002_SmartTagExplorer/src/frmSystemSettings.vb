@@ -138,6 +138,7 @@ Public Class frmSystemSettings
             objSysConfig = Nothing
             objExcelSettings = Nothing
             objWordSettings = Nothing
+            If Not objProgBarFrm Is Nothing Then objProgBarFrm.Close()
             objProgBarFrm = Nothing
         End Try
     End Sub
