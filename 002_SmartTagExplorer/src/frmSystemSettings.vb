@@ -357,6 +357,7 @@ Public Class frmSystemSettings
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "frmMain.cmdSaveSystemSettings_Click")
+            mblnGlobalSettingsInitialized = True
         Finally
             objSystemConfiguration = Nothing
             objWordSettings = Nothing
