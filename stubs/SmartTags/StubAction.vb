@@ -1,6 +1,8 @@
-' Stand-in for a smart tag action DLL: answers the members that Smart Tag Explorer reads.
+' Stand-in for a smart tag action DLL: answers the members that Smart Tag Explorer reads. It
+' acts on the recognizer's smart tag types, so it takes SmartTagCount and SmartTagName from it.
 <System.Runtime.InteropServices.ProgId("SmartTagStub.Action")>
 Public Class StubAction
+    Inherits StubRecognizer
 
     ' One row a verb: smart tag type, Japanese caption, English caption. A verb's ID is its row + 1.
     Private ReadOnly mVerbs(,) As String = {
@@ -8,27 +10,15 @@ Public Class StubAction
         {TypeNames(0), "天気を表示", "Show the weather"},
         {TypeNames(1), "メールを送信", "Send a mail"}}
 
-    Public ReadOnly Property Name(ByVal LocaleID As Integer) As String
+    Public Overrides ReadOnly Property Name(ByVal LocaleID As Integer) As String
         Get
             Return LocaleText(LocaleID, "スタブ アクション", "Stub action")
         End Get
     End Property
 
-    Public ReadOnly Property Desc(ByVal LocaleID As Integer) As String
+    Public Overrides ReadOnly Property Desc(ByVal LocaleID As Integer) As String
         Get
             Return LocaleText(LocaleID, "都市と人にアクションを提供します", "Offers actions on cities and persons")
-        End Get
-    End Property
-
-    Public ReadOnly Property SmartTagCount() As Integer
-        Get
-            Return TypeNames.Length
-        End Get
-    End Property
-
-    Public ReadOnly Property SmartTagName(ByVal SmartTagID As Integer) As String
-        Get
-            Return TypeNames(SmartTagID - 1)
         End Get
     End Property
 

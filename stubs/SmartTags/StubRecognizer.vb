@@ -2,13 +2,13 @@
 <System.Runtime.InteropServices.ProgId("SmartTagStub.Recognizer")>
 Public Class StubRecognizer
 
-    Public ReadOnly Property Name(ByVal LocaleID As Integer) As String
+    Public Overridable ReadOnly Property Name(ByVal LocaleID As Integer) As String
         Get
             Return LocaleText(LocaleID, "スタブ レコグナイザ", "Stub recognizer")
         End Get
     End Property
 
-    Public ReadOnly Property Desc(ByVal LocaleID As Integer) As String
+    Public Overridable ReadOnly Property Desc(ByVal LocaleID As Integer) As String
         Get
             Return LocaleText(LocaleID, "都市名と人名を認識します", "Recognizes city and person names")
         End Get
