@@ -19,7 +19,7 @@ Public Class frmMainTests
     End Sub
 
     ' Mono keeps registry key names in lower case.
-    Friend Shared Function ProgIDs(ByVal lst As System.Windows.Forms.ListView) As String()
+    Private Shared Function ProgIDs(ByVal lst As System.Windows.Forms.ListView) As String()
         Return lst.Items.Cast(Of System.Windows.Forms.ListViewItem).Select(Function(item) item.SubItems(1).Text.ToLower).ToArray
     End Function
 
