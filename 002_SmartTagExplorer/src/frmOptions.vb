@@ -80,17 +80,16 @@ Public Class frmOptions
                 mfrmMain.LocaleID = CInt(Trim(Me.txtLocaleID.Text))
             End If
             ' This runs after the new values are stored, so the refreshed details use them. Each
-            ' tab is selected before its list is read, then the user's tab j is restored. If
-            ' either list has no selected item, SelectedItems(0) throws and the form stays open,
-            ' though the settings are already saved.
+            ' tab is selected before its list is read, then the user's tab j is restored. A list
+            ' with no selected item has no details to refresh.
             With mfrmMain
                 j = .tabMain.SelectedIndex
                 .tabMain.SelectedIndex = 0
                 .lstRec.Focus()
-                .recDisplayRecognizerDetails(.lstRec.SelectedItems(0).SubItems(1).Text)
+                If .lstRec.SelectedItems.Count > 0 Then .recDisplayRecognizerDetails(.lstRec.SelectedItems(0).SubItems(1).Text)
                 .tabMain.SelectedIndex = 1
                 .lstAct.Focus()
-                .actDisplayActionDetails(.lstAct.SelectedItems(0).SubItems(1).Text)
+                If .lstAct.SelectedItems.Count > 0 Then .actDisplayActionDetails(.lstAct.SelectedItems(0).SubItems(1).Text)
                 .tabMain.SelectedIndex = j
             End With
             Me.Close()
