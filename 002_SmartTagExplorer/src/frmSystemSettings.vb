@@ -99,9 +99,8 @@ Public Class frmSystemSettings
                 ' instance that supplied the global values.
                 objExcelSettings = objSysConfig.ExcelSettings
                 With objExcelSettings
-                    ' IIf returns Object, and Option Strict Off converts 1 to Checked and 0 to
-                    ' Unchecked.
-                    Me.chkExcelLabelData.CheckState = IIf(.LabeldatawithSmartTags = True, 1, 0)
+                    ' IIf returns Object, which Option Strict Off converts back to CheckState.
+                    Me.chkExcelLabelData.CheckState = IIf(.LabeldatawithSmartTags = True, CheckState.Checked, CheckState.Unchecked)
                 End With
 
                 With objProgBarFrm
@@ -112,12 +111,12 @@ Public Class frmSystemSettings
 
                 objWordSettings = objSysConfig.WordSettings
                 With objWordSettings
-                    Me.chkWordLabelText.CheckState = IIf(.LabelTextwithSmartTags = True, 1, 0)
-                    Me.chkWordEmbedSmartTags.CheckState = IIf(.EmbedSmartTags = True, 1, 0)
-                    Me.chkWordShowActions.CheckState = IIf(.ShowSmartTagActionbuttons = True, 1, 0)
-                    Me.chkWordSaveAsXMLProps.CheckState = IIf(.SmartTagsAsXMLProps = True, 1, 0)
-                    Me.chkWordEmailOptionsEmbed.CheckState = IIf(.EmailOptionsEmbedSmartTag = True, 1, 0)
-                    Me.chkWordEmailOptionsFilter.CheckState = IIf(.EmailOptionsFilterHTMLBeforeSending = True, 1, 0)
+                    Me.chkWordLabelText.CheckState = IIf(.LabelTextwithSmartTags = True, CheckState.Checked, CheckState.Unchecked)
+                    Me.chkWordEmbedSmartTags.CheckState = IIf(.EmbedSmartTags = True, CheckState.Checked, CheckState.Unchecked)
+                    Me.chkWordShowActions.CheckState = IIf(.ShowSmartTagActionbuttons = True, CheckState.Checked, CheckState.Unchecked)
+                    Me.chkWordSaveAsXMLProps.CheckState = IIf(.SmartTagsAsXMLProps = True, CheckState.Checked, CheckState.Unchecked)
+                    Me.chkWordEmailOptionsEmbed.CheckState = IIf(.EmailOptionsEmbedSmartTag = True, CheckState.Checked, CheckState.Unchecked)
+                    Me.chkWordEmailOptionsFilter.CheckState = IIf(.EmailOptionsFilterHTMLBeforeSending = True, CheckState.Checked, CheckState.Unchecked)
                 End With
 
                 ' Save stays disabled until a change handler sees a real edit after loading.
