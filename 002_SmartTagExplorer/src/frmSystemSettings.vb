@@ -33,9 +33,7 @@ Public Class frmSystemSettings
     Private Sub cmdPickColor_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPickColor.Click
         Try
 
-            Dim dgRslt As DialogResult
-            dgRslt = Me.ColorDialog1.ShowDialog
-            If dgRslt = DialogResult.OK Then
+            If Me.ColorDialog1.ShowDialog = DialogResult.OK Then
                 ' ToArgb packs the colour as AARRGGBB, so masking with &HFFFFFF drops the alpha
                 ' byte and keeps 24-bit RGB as a decimal string; for example, opaque red
                 ' &HFFFF0000 becomes 16711680.
