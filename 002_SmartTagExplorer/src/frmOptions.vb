@@ -55,7 +55,7 @@ Public Class frmOptions
         End Try
     End Sub
     Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
-        Dim j As Integer
+        Dim intSelectedTab As Integer
         Try
             If Trim(cboAppName.Text) = "" Then
                 MessageBox.Show("アプリケーション名を指定してください。")
@@ -80,17 +80,17 @@ Public Class frmOptions
                 mfrmMain.LocaleID = CInt(Trim(Me.txtLocaleID.Text))
             End If
             ' This runs after the new values are stored, so the refreshed details use them. Each
-            ' tab is selected before its list is read, then the user's tab j is restored. A list
+            ' tab is selected before its list is read, then the user's tab is restored. A list
             ' with no selected item has no details to refresh.
             With mfrmMain
-                j = .tabMain.SelectedIndex
+                intSelectedTab = .tabMain.SelectedIndex
                 .tabMain.SelectedIndex = 0
                 .lstRec.Focus()
                 If .lstRec.SelectedItems.Count > 0 Then .recDisplayRecognizerDetails(.lstRec.SelectedItems(0).SubItems(1).Text)
                 .tabMain.SelectedIndex = 1
                 .lstAct.Focus()
                 If .lstAct.SelectedItems.Count > 0 Then .actDisplayActionDetails(.lstAct.SelectedItems(0).SubItems(1).Text)
-                .tabMain.SelectedIndex = j
+                .tabMain.SelectedIndex = intSelectedTab
             End With
             Me.Close()
         Catch ex As System.Exception
